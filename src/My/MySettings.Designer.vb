@@ -48,4 +48,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.QSCalc.My.MySettings
+            Get
+                Return Global.QSCalc.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
