@@ -34,8 +34,8 @@ Public Class frmMain
         DS = New DataSet()
         DS.ReadXml(xmlDataFileReader)
 
-        dgConversions.DataSource = DS.Tables(0)
         dgConversions.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        dgConversions.DataSource = DS.Tables(0)
 
         txbDisplay.Text = accumulator
     End Sub
