@@ -33,6 +33,7 @@ Public Class frmMain
         Dim DS As DataSet
         DS = New DataSet()
         DS.ReadXml(xmlDataFileReader)
+        xmlDataFileReader.Close()
 
         dgConversions.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         dgConversions.DataSource = DS.Tables(0)
@@ -41,10 +42,11 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' This needs a selected row and a column named "factor". Full-row, single selection keeps
-    ''' SelectedRows(0) to one row.
+    ''' This needs a column named "factor"; with no selected row it does nothing. Full-row, single
+    ''' selection keeps SelectedRows(0) to one row.
     ''' </summary>
     Private Sub SendToCalc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendToCalc.Click
+        If dgConversions.SelectedRows.Count = 0 Then Exit Sub
         'Get selected cell from the datagridview and put it into the calculator
         txbDisplay.Text = dgConversions.SelectedRows(0).Cells("factor").Value
 
@@ -135,14 +137,15 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The unary keys replace the accumulator but leave curr_op and startNewNumber as they are.
+    ''' The unary keys replace the display, and the accumulator only when no operator is pending, so
+    ''' a pending left operand is kept. They leave curr_op and startNewNumber as they are.
     ''' Math.Sqrt of a negative gives NaN, which is shown and taped as is.
     ''' </summary>
     Private Sub Sqrt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSqrt.Click
         Dim d As Double
         If Double.TryParse(txbDisplay.Text, d) Then
-            accumulator = Math.Sqrt(d)
-            txbDisplay.Text = accumulator
+            If curr_op = Ops.None Then accumulator = Math.Sqrt(d)
+            txbDisplay.Text = Math.Sqrt(d)
             txbTape.Text &= d & " sqrt" & vbCrLf
         End If
     End Sub
@@ -150,8 +153,8 @@ Public Class frmMain
     Private Sub FlipSign(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSign.Click
         Dim d As Double
         If Double.TryParse(txbDisplay.Text, d) Then
-            accumulator = d * -1
-            txbDisplay.Text = accumulator
+            If curr_op = Ops.None Then accumulator = d * -1
+            txbDisplay.Text = d * -1
             txbTape.Text &= d & " * -1" & vbCrLf
         End If
     End Sub
@@ -159,8 +162,8 @@ Public Class frmMain
     Private Sub Percent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPct.Click
         Dim d As Double
         If Double.TryParse(txbDisplay.Text, d) Then
-            accumulator = d / 100
-            txbDisplay.Text = accumulator
+            If curr_op = Ops.None Then accumulator = d / 100
+            txbDisplay.Text = d / 100
             txbTape.Text &= d & " %" & vbCrLf
         End If
     End Sub
@@ -172,8 +175,8 @@ Public Class frmMain
     Private Sub Inverse(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInverse.Click
         Dim d As Double
         If Double.TryParse(txbDisplay.Text, d) Then
-            accumulator = 1 / d
-            txbDisplay.Text = accumulator
+            If curr_op = Ops.None Then accumulator = 1 / d
+            txbDisplay.Text = 1 / d
             txbTape.Text &= "1 / " & d & vbCrLf
         End If
     End Sub

@@ -53,6 +53,9 @@ Public Class FrmMainTests
         grid.Rows(1).Selected = True
         Press("btnSendToCalc", "btn5")
         Assert.Equal("0.30485", Display)
+        grid.ClearSelection()
+        Press("btnCE", "btnSendToCalc")
+        Assert.Equal("0", Display)
     End Sub
 
     <Fact>
@@ -89,6 +92,8 @@ Public Class FrmMainTests
         Press("btnCE", "btn4", "btnInverse")
         Assert.Equal("0.25", Display)
         Assert.Equal("9 sqrt|5 * -1|50 %|1 / 4|", Tape.Replace(vbCrLf, "|"))
+        Press("btnCE", "btn2", "btnAdd", "btn9", "btnSqrt", "btnEquals")
+        Assert.Equal("5", Display)
     End Sub
 
     <Fact>
