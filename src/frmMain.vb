@@ -70,10 +70,10 @@ Public Class frmMain
     End Sub
 
     Private Sub StoreInMemory(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMS.Click
-        Dim em As Double
+        Dim d As Double
         ' Text that does not parse stores 0 rather than keeping the old memory.
-        If Double.TryParse(txbDisplay.Text, em) Then
-            memory = em
+        If Double.TryParse(txbDisplay.Text, d) Then
+            memory = d
         Else
             memory = 0
         End If
